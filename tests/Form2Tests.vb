@@ -1,15 +1,10 @@
 Imports Xunit
 
 Public Class Form2Tests
-    Private ReadOnly forms As Global.lungoapp.My.MyProject.MyForms = Global.lungoapp.My.MyProject.Forms
-
     ' Opens "Aggiungi blocco" from the main window, with testo holding the given text and the caret after it.
     Private Function OpenDialog(held As String) As Global.lungoapp.Form2
-        forms.Form1.Show()
-        forms.Form1.testo.Text = held
-        forms.Form1.testo.SelectionStart = held.Length
-        forms.Form1.Button1.PerformClick()
-        Return forms.Form2
+        Shown(held).Button1.PerformClick()
+        Return Forms.Form2
     End Function
 
     <Fact>
@@ -17,7 +12,7 @@ Public Class Form2Tests
         Dim dialog = OpenDialog("")
         dialog.TextBox2.Text = "home"
         dialog.Button17.PerformClick()
-        Assert.Equal("home=crea.schermo(lineare,orizzontale)" & vbCrLf & "aggiungi.schermo(home)", forms.Form1.testo.Text)
+        Assert.Equal("home=crea.schermo(lineare,orizzontale)" & vbCrLf & "aggiungi.schermo(home)", Forms.Form1.testo.Text)
         Assert.True(dialog.IsDisposed)
     End Sub
 
@@ -27,7 +22,7 @@ Public Class Form2Tests
         dialog.TextBox2.Text = "dettaglio"
         dialog.TextBox3.Text = "home"
         dialog.Button27.PerformClick()
-        Assert.Equal("x=1" & vbCrLf & "dettaglio=crea.schermo(lineare,centrale,pienoxy)" & vbCrLf & "home.aggiungi.a.schermo(dettaglio)", forms.Form1.testo.Text)
+        Assert.Equal("x=1" & vbCrLf & "dettaglio=crea.schermo(lineare,centrale,pienoxy)" & vbCrLf & "home.aggiungi.a.schermo(dettaglio)", Forms.Form1.testo.Text)
         Assert.True(dialog.IsDisposed)
     End Sub
 End Class

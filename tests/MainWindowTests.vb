@@ -7,15 +7,13 @@ Imports Xunit
 Public Class MainWindowTests
     <Fact>
     Public Sub ButtonsOpenTheTwoDialogs()
-        Dim forms = Global.lungoapp.My.MyProject.Forms
-        forms.Form1.Show()
-        forms.Form1.Button1.PerformClick()
-        Assert.True(forms.Form2.Visible)
-        Assert.Equal("Aggiungi blocco", forms.Form2.Text)
-        forms.Form1.Button2.PerformClick()
-        Assert.True(forms.Form11.Visible)
-        Assert.Equal("Aggiungi istruzione", forms.Form11.Text)
-        forms.Form2.Close()
-        forms.Form11.Close()
+        Shown("").Button1.PerformClick()
+        Assert.True(Forms.Form2.Visible)
+        Assert.Equal("Aggiungi blocco", Forms.Form2.Text)
+        Forms.Form1.Button2.PerformClick()
+        Assert.True(Forms.Form11.Visible)
+        Assert.Equal("Aggiungi istruzione", Forms.Form11.Text)
+        Forms.Form2.Close()
+        Forms.Form11.Close()
     End Sub
 End Class
