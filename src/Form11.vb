@@ -85,9 +85,9 @@ Public Class Form11
         If (scelta = 28) Then Form1.testo.SelectedText = TextBox1.Text & ".preleva.mese"
         If (scelta = 29) Then Form1.testo.SelectedText = TextBox1.Text & ".preleva.giorno"
         If (scelta = 30) Then Form1.testo.SelectedText = TextBox1.Text & ".preleva.giorno.settimana"
-        If (scelta = 31) Then Form1.testo.SelectedText = TextBox1.Text & ".preleva.giorno.ore"
-        If (scelta = 32) Then Form1.testo.SelectedText = TextBox1.Text & ".preleva.giorno.minuti"
-        If (scelta = 33) Then Form1.testo.SelectedText = TextBox1.Text & ".preleva.giorno.secondi"
+        If (scelta = 31) Then Form1.testo.SelectedText = TextBox1.Text & ".preleva.ore"
+        If (scelta = 32) Then Form1.testo.SelectedText = TextBox1.Text & ".preleva.minuti"
+        If (scelta = 33) Then Form1.testo.SelectedText = TextBox1.Text & ".preleva.secondi"
         ' Up to three blocks are written one after another. Setting SelectedText leaves the caret
         ' after the inserted text, so they appear in the order se, altrimenti.se, altrimenti.
         If (scelta = 34) Then

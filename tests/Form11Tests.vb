@@ -86,9 +86,9 @@ Public Class Form11Tests
     <InlineData("Button30", "d", Nothing, Nothing, Nothing, "d.preleva.mese")>
     <InlineData("Button31", "d", Nothing, Nothing, Nothing, "d.preleva.giorno")>
     <InlineData("Button32", "d", Nothing, Nothing, Nothing, "d.preleva.giorno.settimana")>
-    <InlineData("Button33", "d", Nothing, Nothing, Nothing, "d.preleva.giorno.ore")>
-    <InlineData("Button34", "d", Nothing, Nothing, Nothing, "d.preleva.giorno.minuti")>
-    <InlineData("Button35", "d", Nothing, Nothing, Nothing, "d.preleva.giorno.secondi")>
+    <InlineData("Button33", "d", Nothing, Nothing, Nothing, "d.preleva.ore")>
+    <InlineData("Button34", "d", Nothing, Nothing, Nothing, "d.preleva.minuti")>
+    <InlineData("Button35", "d", Nothing, Nothing, Nothing, "d.preleva.secondi")>
     Public Sub Dates(button As String, t1 As String, t2 As String, t3 As String, t4 As String, expected As String)
         Assert.Equal(expected, Insert(button, t1, t2, t3, t4))
     End Sub
