@@ -50,19 +50,19 @@ Public Class Form11
     ''' as the hints show.
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        ' Whole statements end with Chr(13) & Chr(10), the line break a Windows TextBox needs.
-        If (scelta = 1) Then Form1.testo.SelectedText = TextBox1.Text & "=ripeti(" & TextBox2.Text & "," & TextBox3.Text & ")" & chr(13) & chr(10)
-        If (scelta = 2) Then Form1.testo.SelectedText = "ferma.ripeti(" & TextBox1.Text & ")" & chr(13) & chr(10)
-        If (scelta = 3) Then Form1.testo.SelectedText = TextBox1.Text & "=nome.app()" & chr(13) & chr(10)
-        If (scelta = 4) Then Form1.testo.SelectedText = TextBox1.Text & "=livello.batteria()" & chr(13) & chr(10)
-        If (scelta = 5) Then Form1.testo.SelectedText = TextBox1.Text & "=appunti()" & chr(13) & chr(10)
-        If (scelta = 6) Then Form1.testo.SelectedText = TextBox1.Text & "=lunghezza.schermo()" & chr(13) & chr(10)
-        If (scelta = 7) Then Form1.testo.SelectedText = TextBox1.Text & "=larghezza.schermo()" & chr(13) & chr(10)
-        If (scelta = 8) Then Form1.testo.SelectedText = TextBox1.Text & "=spazio.libero()" & chr(13) & chr(10)
-        If (scelta = 9) Then Form1.testo.SelectedText = TextBox1.Text & "=modello.cellulare()" & chr(13) & chr(10)
-        If (scelta = 10) Then Form1.testo.SelectedText = TextBox1.Text & "=sistema.operativo()" & chr(13) & chr(10)
-        If (scelta = 11) Then Form1.testo.SelectedText = TextBox1.Text & "=nome.utente()" & chr(13) & chr(10)
-        If (scelta = 12) Then Form1.testo.SelectedText = TextBox1.Text & "=volume.sistema()" & chr(13) & chr(10)
+        ' Whole statements end with vbCrLf, the line break a Windows TextBox needs.
+        If (scelta = 1) Then Form1.testo.SelectedText = TextBox1.Text & "=ripeti(" & TextBox2.Text & "," & TextBox3.Text & ")" & vbCrLf
+        If (scelta = 2) Then Form1.testo.SelectedText = "ferma.ripeti(" & TextBox1.Text & ")" & vbCrLf
+        If (scelta = 3) Then Form1.testo.SelectedText = TextBox1.Text & "=nome.app()" & vbCrLf
+        If (scelta = 4) Then Form1.testo.SelectedText = TextBox1.Text & "=livello.batteria()" & vbCrLf
+        If (scelta = 5) Then Form1.testo.SelectedText = TextBox1.Text & "=appunti()" & vbCrLf
+        If (scelta = 6) Then Form1.testo.SelectedText = TextBox1.Text & "=lunghezza.schermo()" & vbCrLf
+        If (scelta = 7) Then Form1.testo.SelectedText = TextBox1.Text & "=larghezza.schermo()" & vbCrLf
+        If (scelta = 8) Then Form1.testo.SelectedText = TextBox1.Text & "=spazio.libero()" & vbCrLf
+        If (scelta = 9) Then Form1.testo.SelectedText = TextBox1.Text & "=modello.cellulare()" & vbCrLf
+        If (scelta = 10) Then Form1.testo.SelectedText = TextBox1.Text & "=sistema.operativo()" & vbCrLf
+        If (scelta = 11) Then Form1.testo.SelectedText = TextBox1.Text & "=nome.utente()" & vbCrLf
+        If (scelta = 12) Then Form1.testo.SelectedText = TextBox1.Text & "=volume.sistema()" & vbCrLf
         ' Codes 13 to 33 add no line break. Their text lands inline at the caret, for use inside
         ' an expression or on the right of an assignment.
         If (scelta = 13) Then Form1.testo.SelectedText = "arrotonda(" & TextBox1.Text & ")"
@@ -93,20 +93,20 @@ Public Class Form11
         If (scelta = 34) Then
             ' Each block gets an empty line between its opening and its closing keyword, for the
             ' user to fill in.
-            Form1.testo.SelectedText = "se (" & TextBox1.Text & ")" & chr(13) & chr(10) & chr(13) & chr(10) & "fine.se" & chr(13) & chr(10)
+            Form1.testo.SelectedText = "se (" & TextBox1.Text & ")" & vbCrLf & vbCrLf & "fine.se" & vbCrLf
             ' The altrimenti.se block is written only when its field is non-empty.
-            If (TextBox2.Text <> "") Then Form1.testo.SelectedText = "altrimenti.se (" & TextBox2.Text & ")" & chr(13) & chr(10) & chr(13) & chr(10) & "fine.altrimenti.se" & chr(13) & chr(10)
+            If (TextBox2.Text <> "") Then Form1.testo.SelectedText = "altrimenti.se (" & TextBox2.Text & ")" & vbCrLf & vbCrLf & "fine.altrimenti.se" & vbCrLf
             ' The altrimenti block depends only on the checkbox, so it can follow the se block
             ' even with no altrimenti.se.
-            If (CheckBox1.Checked = True) Then Form1.testo.SelectedText = "altrimenti" & chr(13) & chr(10) & chr(13) & chr(10) & "fine.altrimenti" & chr(13) & chr(10)
+            If (CheckBox1.Checked = True) Then Form1.testo.SelectedText = "altrimenti" & vbCrLf & vbCrLf & "fine.altrimenti" & vbCrLf
         End If
 
         ' Unlike the se block, the loop blocks have no empty line between opening and closing.
-        If (scelta = 35) Then Form1.testo.SelectedText = "fino.a.che (" & TextBox1.Text & ")" & chr(13) & chr(10) & "fine.fino.a.che" & chr(13) & chr(10)
-        If (scelta = 36) Then Form1.testo.SelectedText = "considera (" & TextBox1.Text & ")" & chr(13) & chr(10) & "fine.considera" & chr(13) & chr(10)
+        If (scelta = 35) Then Form1.testo.SelectedText = "fino.a.che (" & TextBox1.Text & ")" & vbCrLf & "fine.fino.a.che" & vbCrLf
+        If (scelta = 36) Then Form1.testo.SelectedText = "considera (" & TextBox1.Text & ")" & vbCrLf & "fine.considera" & vbCrLf
         ' The word salva is fixed; only the file name and the text come from the fields.
-        If (scelta = 37) Then Form1.testo.SelectedText = "scrivi.file (" & TextBox1.Text & "," & TextBox2.Text & ",salva)" & chr(13) & chr(10)
-        If (scelta = 38) Then Form1.testo.SelectedText = TextBox1.Text & "=leggi.file (" & TextBox2.Text & ")" & chr(13) & chr(10)
+        If (scelta = 37) Then Form1.testo.SelectedText = "scrivi.file (" & TextBox1.Text & "," & TextBox2.Text & ",salva)" & vbCrLf
+        If (scelta = 38) Then Form1.testo.SelectedText = TextBox1.Text & "=leggi.file (" & TextBox2.Text & ")" & vbCrLf
         ' The dialog closes after one insertion, so every new statement needs a new pass through
         ' the dialog.
         Me.Close()
@@ -260,7 +260,7 @@ Public Class Form11
     ''' </summary>
     Private Sub Button15_Click(sender As Object, e As EventArgs) Handles Button15.Click
         cancella()
-        Form1.testo.SelectedText = "pi.greco" & chr(13) & chr(10)
+        Form1.testo.SelectedText = "pi.greco" & vbCrLf
         Me.Close()
     End Sub
 
